@@ -206,6 +206,123 @@ Public Enum enum_earveRegistriParing_v1Response_Klient_Staatus
     MR
 End Enum
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ServiceModel.ServiceContractAttribute([Namespace]:="http://arireg.x-road.eu/producer/", ConfigurationName:="RikService.AriregXtee")>  _
+Public Interface AriregXtee
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function debugAdapter_v1(ByVal request As debugAdapter_v11) As debugAdapter_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function detailandmed_v1(ByVal request As detailandmed_v11) As detailandmed_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function detailandmed_v2(ByVal request As detailandmed_v21) As detailandmed_v2Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function detailandmed_v3(ByVal request As detailandmed_v31) As detailandmed_v3Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function ettevotjaDokumentideLoetelu_v1(ByVal request As ettevotjaDokumentideLoetelu_v11) As ettevotjaDokumentideLoetelu_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function ettevotjaMuudatusedTasuline_v1(ByVal request As ettevotjaMuudatusedTasuline_v11) As ettevotjaMuudatusedTasuline_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function ettevotjaRekvisiididFail_v1(ByVal request As ettevotjaRekvisiididFail_v11) As ettevotjaRekvisiididFail_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function ettevotjaRekvisiidid_v1(ByVal request As ettevotjaRekvisiidid_v11) As ettevotjaRekvisiidid_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function ettevotjaRekvisiidid_v2(ByVal request As ettevotjaRekvisiidid_v21) As ettevotjaRekvisiidid_v2Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function ettevottegaSeotudIsikud_v1(ByVal request As ettevottegaSeotudIsikud_v11) As ettevottegaSeotudIsikud_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function esindus_v1(ByVal request As esindus_v11) As esindus_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function esindus_v2(ByVal request As esindus_v21) As esindus_v2Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function klassifikaatorid_v1(ByVal request As klassifikaatorid_v11) As klassifikaatorid_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function lihtandmedTasuta_v1(ByVal request As lihtandmedTasuta_v11) As lihtandmedTasuta_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function lihtandmed_v1(ByVal request As lihtandmed_v11) As lihtandmed_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function lihtandmed_v2(ByVal request As lihtandmed_v21) As lihtandmed_v2Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function lihtandmed_v3(ByVal request As lihtandmed_v31) As lihtandmed_v3Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function majandusaastaAruanneteLoetelu_v1(ByVal request As majandusaastaAruanneteLoetelu_v11) As majandusaastaAruanneteLoetelu_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function majandusaastaAruanneteKirjed_v1(ByVal request As majandusaastaAruanneteKirjed_v11) As majandusaastaAruanneteKirjed_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function seotudIsikuOtsing_v1(ByVal request As seotudIsikuOtsing_v11) As seotudIsikuOtsing_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function aruandeAuditeerimiseAndmed_v1(ByVal request As aruandeAuditeerimiseAndmed_v11) As aruandeAuditeerimiseAndmed_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function aruandeMyygituluEMTAKjargi_v1(ByVal request As aruandeMyygituluEMTAKjargi_v11) As aruandeMyygituluEMTAKjargi_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function toimikuDokument_v1(ByVal request As toimikuDokument_v11) As toimikuDokument_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function tegelikudKasusaajad_v1(ByVal request As tegelikudKasusaajad_v11) As tegelikudKasusaajad_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function kandedMaarused_v1(ByVal request As kandedMaarused_v11) As kandedMaarused_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function earveLisaKlient_v1(ByVal request As earveLisaKlient_v11) As earveLisaKlient_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function earveEemaldaKlient_v1(ByVal request As earveEemaldaKlient_v11) As earveEemaldaKlient_v1Response1
+    
+    <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+     System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+    Function earveRegistriParing_v1(ByVal request As earveRegistriParing_v11) As earveRegistriParing_v1Response1
+End Interface
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")>  _
 Partial Public Class AriregXteeClient
@@ -220,6 +337,8 @@ Partial Public Class AriregXteeClient
         MyBase.New
     End Sub
     
+#If NETFRAMEWORK Then
+    ' These three read the named endpoint from configuration, which only .NET Framework's WCF does.
     ''' <summary>
     ''' The name selects one endpoint element from configuration. The binding and address both
     ''' come from that element.
@@ -239,6 +358,7 @@ Partial Public Class AriregXteeClient
     Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
         MyBase.New(endpointConfigurationName, remoteAddress)
     End Sub
+#End If
     
     ''' <summary>
     ''' Nothing is read from configuration here. The caller supplies the binding and the address

@@ -28,7 +28,7 @@ Friend Module Globals
         While Right(LogText, 2) = vbCrLf
             LogText = Left(LogText, Len(LogText) - 2)
         End While
-        objStreamWriter.WriteLine(Left(My.Application.Info.AssemblyName, 9) & "[" & Now.ToString("dd.MM hh:mm:ss") & "]" & LogText)
+        objStreamWriter.WriteLine(Left(GetType(Globals).Assembly.GetName().Name, 9) & "[" & Now.ToString("dd.MM hh:mm:ss") & "]" & LogText)
 
         'Close the file
         objStreamWriter.Close()
