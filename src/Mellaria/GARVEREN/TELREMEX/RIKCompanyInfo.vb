@@ -244,7 +244,6 @@ Public Class RIKCompanyInfo
         If URL = "" Then
             URL = "https://ariregxmlv6.rik.ee/"
         End If
-        URL = "https://ariregxmlv6.rik.ee/"
         Dim endpoint = New EndpointAddress(URL)
         mClient = New AriregXteeClient(binding, endpoint)
         ' The same Username and Password are also sent in the body of each company request.
