@@ -27,6 +27,7 @@ Public Class RIKCompanyInfoTests
         Assert.Equal({"Päikese Pagar OÜ", "Pagari Tarne OÜ"}, Names(info))
         Assert.Equal("2", info.Response.leitud_ettevotjate_arv)
         Assert.Contains("<ariregistri_kood>10000018</ariregistri_kood>", info.ResponseXMLString)
+        Assert.True(XNode.DeepEquals(XElement.Parse(info.ResponseXMLString), XElement.Parse(info.ResponseXML.OuterXml)))
     End Sub
 
     <Fact>

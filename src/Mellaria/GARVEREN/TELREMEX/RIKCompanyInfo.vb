@@ -148,10 +148,12 @@ Public Class RIKCompanyInfo
             ' returned string.
             q = 23 : sb = sb.Replace("xmlns=""http://arireg.x-road.eu/producer/""", "")
             q = 24 : mBody = sb.ToString()
+            Dim doc = New XmlDocument() : doc.LoadXml(mBody) : mResponseXML = doc.DocumentElement
             q = 25
             GetEInvoicesInfo = True
         Catch ex As Exception
             ' The message stays in LastError and the exception still reaches the caller.
+            Globals.WriteLog("GetEInvoicesInfo q=" & q & " " & ex.Message)
             q = 27 : mErrText = ex.Message : q = 28 : Throw
         End Try
     End Function
@@ -167,7 +169,7 @@ Public Class RIKCompanyInfo
         Dim q As Integer = 1
         ' These are cleared first, so a lookup that sends nothing or fails leaves no earlier text.
         mErrText = ""
-        q = 2 : mBody = "" : q = 3
+        q = 2 : mBody = "" : mResponseXML = Nothing : q = 3
         Try
             q = 4 : Globals.mLogFileName = Globals.GetAppDataFolder() & "\Mellaria\GARVEREN\RIK\RIKCompanyInfo.log"
             q = 5 : If mClient Is Nothing Then
@@ -211,6 +213,7 @@ Public Class RIKCompanyInfo
                     q = 33 : serializer.Serialize(writer, Response.ettevotjaRekvisiidid_v1Response.keha)
                     q = 34 : sb = sb.Replace("xmlns=""http://arireg.x-road.eu/producer/""", "")
                     q = 35 : mBody = sb.ToString()
+                    Dim doc = New XmlDocument() : doc.LoadXml(mBody) : mResponseXML = doc.DocumentElement
                     ' Response keeps this object until a later lookup returns one. A lookup that
                     ' sends nothing does not clear it.
                     q = 36 : mResponseBodyObject = Response.ettevotjaRekvisiidid_v1Response.keha
@@ -218,7 +221,8 @@ Public Class RIKCompanyInfo
                 End If
                 q = 38
                 _GetCompanyInfo = True
-            Catch ex As Exception : q = 40 : mErrText = ex.Message : q = 41 : Throw
+            Catch ex As Exception : Globals.WriteLog("_GetCompanyInfo q=" & q & " " & ex.Message)
+                q = 40 : mErrText = ex.Message : q = 41 : Throw
         End Try
     End Function
 
