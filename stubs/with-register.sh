@@ -34,8 +34,6 @@ export SSL_CERT_FILE="$work/ca-bundle.pem"
 echo "stand-in of the register service at $ARIREG_URL (user $ARIREG_USER, password $ARIREG_PASSWORD)" >&2
 if [ $# -eq 0 ]; then
     wait $pid
-    exit
+else
+    "$@"
 fi
-status=0
-"$@" || status=$?
-exit $status
